@@ -11,7 +11,7 @@ Public Class MonthFm
             DateString = DD.Text & "/" & TheMonth & "/" & YY.Text
             'A month that lacks the date is no date, so it is skipped
             If IsDate(DateString) Then
-                If Format(CDate(DateString), "dddd") = Day.Text Then Found.Add(Format(CDate(DateString), "MMMM"))
+                If Format(CDate(DateString), "dddd") = Day.Text Then Found.Add(MonthName(TheMonth))
             End If
         Next
         ' Empty text reads as 0, so an empty date or year is rejected here.
