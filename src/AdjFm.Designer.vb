@@ -124,7 +124,7 @@ Partial Class AdjFm
         'DD1
         '
         Me.DD1.FormattingEnabled = True
-        Me.DD1.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8"})
+        Me.DD1.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31"})
         Me.DD1.Location = New System.Drawing.Point(168, 55)
         Me.DD1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DD1.Name = "DD1"

@@ -7,9 +7,8 @@ Public Class AdjFm
         Dim DoIt As String = DD1.Text + "/" + MM1.Text + "/" + YY1.Text
         Dim GoodDate As Date
 
-        If IsDate(DoIt) = True Then
-            GoodDate = CDate(DoIt)
-        Else
+        ' Read day first whatever the regional setting.
+        If Date.TryParse(DoIt, New Globalization.CultureInfo("en-GB"), Nothing, GoodDate) = False Then
             Err = False
             Answer.Text = "Sorry - there is an error in your date."
         End If

@@ -109,7 +109,7 @@ Partial Class CompFm
         'DD1
         '
         Me.DD1.FormattingEnabled = True
-        Me.DD1.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8"})
+        Me.DD1.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31"})
         Me.DD1.Location = New System.Drawing.Point(169, 55)
         Me.DD1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DD1.Name = "DD1"
@@ -147,7 +147,7 @@ Partial Class CompFm
         'DD2
         '
         Me.DD2.FormattingEnabled = True
-        Me.DD2.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8"})
+        Me.DD2.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31"})
         Me.DD2.Location = New System.Drawing.Point(169, 103)
         Me.DD2.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DD2.Name = "DD2"

@@ -8,18 +8,15 @@ Public Class CompFm
         Dim datestring As String
         Dim difference As Integer
 
+        ' Each date is read day first whatever the regional setting.
         datestring = DD1.Text & "/" & MM1.Text & "/" & YY1.Text
-        If IsDate(datestring) Then
-            date1 = CDate(datestring)
-        Else
+        If Date.TryParse(datestring, New Globalization.CultureInfo("en-GB"), Nothing, date1) = False Then
             OK = False
             Answer.Text = "Sorry - there is an error in your first date."
         End If
 
         datestring = DD2.Text & "/" & MM2.Text & "/" & YY2.Text
-        If IsDate(datestring) Then
-            date2 = CDate(datestring)
-        Else
+        If Date.TryParse(datestring, New Globalization.CultureInfo("en-GB"), Nothing, date2) = False Then
             OK = False
             Answer.Text = "Sorry - there is an error in your second date."
         End If

@@ -4,14 +4,15 @@ Public Class DateFm
     End Sub
     Private Sub Find_Click(sender As Object, e As EventArgs) Handles Find.Click
         Dim DateString As String
+        Dim TheDate As Date
         Dim Found As New List(Of String)
         'Try each date of the month
         For TheDay As Integer = 1 To 31
             'Join the strings with separators
             DateString = TheDay & "/" & MM.Text & "/" & YY.Text
-            'Keep the valid dates that fall on the chosen day
-            If IsDate(DateString) Then
-                If Format(CDate(DateString), "dddd") = Day.Text Then Found.Add(TheDay)
+            'Keep the valid dates, read day first in any regional setting, that fall on the chosen day
+            If Date.TryParse(DateString, New Globalization.CultureInfo("en-GB"), Nothing, TheDate) Then
+                If TheDate.DayOfWeek.ToString() = Day.Text Then Found.Add(TheDay)
             End If
         Next
         ' Empty text reads as 0, so an empty month or year is rejected here.

@@ -12,10 +12,8 @@ Public Class DayFm
         ResultOK = False
         'Join the strings with separators
         DateString = DD.Text + "/" + MM.Text + "/" + YY.Text
-        'Check that this is valid date
-        If IsDate(DateString) Then
-            'Convert to date format
-            TheDate = CDate(DateString)
+        'Check that this is valid date, read day first whatever the regional setting, and convert it
+        If Date.TryParse(DateString, New Globalization.CultureInfo("en-GB"), Nothing, TheDate) Then
             'Format and show it
             Me.Day.Text = Format(TheDate, "dddd")
             Me.Day.Visible = True

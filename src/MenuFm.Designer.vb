@@ -161,8 +161,7 @@ Partial Class MenuFm
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(203, 39)
         Me.Label6.TabIndex = 10
-        Me.Label6.Text = "Given a start date and an adjustment in Days or Weeks and DaysGiven a start date " &
-    "and an adjustment in Days or Weeks and Days"
+        Me.Label6.Text = "Given a start date and an adjustment in Days or Weeks and Days"
         '
         'MenuFm
         '

@@ -4,14 +4,15 @@ Public Class MonthFm
     End Sub
     Private Sub Find_Click(sender As Object, e As EventArgs) Handles Find.Click
         Dim DateString As String
+        Dim TheDate As Date
         Dim Found As New List(Of String)
         'Try the date in each month of the year
         For TheMonth As Integer = 1 To 12
             'Join the strings with separators
             DateString = DD.Text & "/" & TheMonth & "/" & YY.Text
             'A month that lacks the date is no date, so it is skipped
-            If IsDate(DateString) Then
-                If Format(CDate(DateString), "dddd") = Day.Text Then Found.Add(MonthName(TheMonth))
+            If Date.TryParse(DateString, New Globalization.CultureInfo("en-GB"), Nothing, TheDate) Then
+                If TheDate.DayOfWeek.ToString() = Day.Text Then Found.Add(MonthName(TheMonth))
             End If
         Next
         ' Empty text reads as 0, so an empty date or year is rejected here.

@@ -4,6 +4,7 @@ Public Class YearFm
     End Sub
     Private Sub Find_Click(sender As Object, e As EventArgs) Handles Find.Click
         Dim DateString As String
+        Dim TheDate As Date
         Dim ValidDate As Boolean = False
         Dim Found As New List(Of String)
         'Try the date in each year from 50 years back to 50 years ahead
@@ -11,9 +12,9 @@ Public Class YearFm
             'Join the strings with separators
             DateString = DD.Text & "/" & MM.Text & "/" & TheYear
             'A year that lacks the date (29 February) is skipped
-            If IsDate(DateString) Then
+            If Date.TryParse(DateString, New Globalization.CultureInfo("en-GB"), Nothing, TheDate) Then
                 ValidDate = True
-                If Format(CDate(DateString), "dddd") = Day.Text Then Found.Add(TheYear)
+                If TheDate.DayOfWeek.ToString() = Day.Text Then Found.Add(TheYear)
             End If
         Next
         ' Empty text reads as 0, so an empty date or month is rejected here.

@@ -30,6 +30,10 @@ Public Class DayTests
         Assert.Equal("", Find(form, "DD", "25", "MM", "12", "YY", "2026"))
         Assert.True(Ctl(form, "Day").Visible)
         Assert.Equal("Friday", Ctl(form, "Day").Text)
+        UnderSetting("en-US", Sub()
+                                  Find(form, "DD", "1", "MM", "2", "YY", "2026")
+                                  Assert.Equal("Sunday", Ctl(form, "Day").Text)
+                              End Sub)
 
         Assert.Equal("Sorry, that date is invalid.", Find(form, "MM", "13"))
         Assert.False(Ctl(form, "Day").Visible)
@@ -41,6 +45,7 @@ Public Class DateTests
     Public Sub ListsTheDatesOrRejectsTheYear()
         Dim form = Open("FindDate", "DateFm")
         Assert.Equal("The dates are :- 2, 9, 16, 23, 30", Find(form, "Day", "Monday", "MM", "3", "YY", "2026"))
+        UnderSetting("es-US", Sub() Assert.Equal("The dates are :- 1, 8, 15, 22", Find(form, "Day", "Sunday", "MM", "2", "YY", "2026")))
         Assert.Equal("Sorry, that month or year is invalid.", Find(form, "YY", ""))
     End Sub
 End Class
@@ -50,6 +55,7 @@ Public Class MonthTests
     Public Sub ListsTheMonthsOrRejectsTheDate()
         Dim form = Open("FindMonth", "MonthFm")
         Assert.Equal("The months are :- January, October", Find(form, "Day", "Saturday", "DD", "31", "YY", "2026"))
+        UnderSetting("en-US", Sub() Assert.Equal("The months are :- February, March, November", Find(form, "Day", "Sunday", "DD", "1", "YY", "2026")))
         Assert.Equal("Sorry, that date or year is invalid.", Find(form, "DD", "32"))
     End Sub
 End Class
@@ -60,6 +66,7 @@ Public Class YearTests
         Dim form = Open("Button1", "YearFm")
         Dim years = Enumerable.Range(Date.Now.Year - 50, 101).Where(Function(y) New Date(y, 12, 25).DayOfWeek = DayOfWeek.Friday)
         Assert.Equal("The years are :- " & String.Join(", ", years), Find(form, "Day", "Friday", "DD", "25", "MM", "12"))
+        UnderSetting("es-US", Sub() Assert.Equal("The years are :- " & String.Join(", ", years), Find(form)))
         Assert.Equal("Sorry, that date is invalid.", Find(form, "DD", "30", "MM", "2"))
     End Sub
 End Class
@@ -74,6 +81,7 @@ Public Class CompareTests
         answer = Find(form, "DD2", "15", "MM2", "12", "YY2", "2025")
         Assert.Contains("-17 Days", answer)
         Assert.Contains("-2 weeks and -3 days.", answer)
+        UnderSetting("en-US", Sub() Assert.Contains(" 28 Days", Find(form, "DD1", "1", "MM1", "2", "DD2", "1", "MM2", "3", "YY2", "2026")))
     End Sub
 
     <Fact>
@@ -92,6 +100,10 @@ Public Class AdjustTests
         Assert.Equal("18/01/2026", Ctl(form, "DD2").Text & "/" & Ctl(form, "MM2").Text & "/" & Ctl(form, "YY2").Text)
         Find(form, "AdjSign", "-")
         Assert.Equal("15/12/2025", Ctl(form, "DD2").Text & "/" & Ctl(form, "MM2").Text & "/" & Ctl(form, "YY2").Text)
+        UnderSetting("en-US", Sub()
+                                  Find(form, "DD1", "1", "MM1", "2", "AdjSign", "+", "WkAdj", "0", "DayAdj", "1")
+                                  Assert.Equal("02/02/2026", Ctl(form, "DD2").Text & "/" & Ctl(form, "MM2").Text & "/" & Ctl(form, "YY2").Text)
+                              End Sub)
     End Sub
 
     <Fact>

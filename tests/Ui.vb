@@ -27,4 +27,15 @@ Public Module Ui
         Click(form, "Find")
         Return If(Ctl(form, "Answer").Visible, Ctl(form, "Answer").Text, "")
     End Function
+
+    'Runs the steps under another regional setting, such as a month-first "en-US", as a user's machine may have.
+    Public Sub UnderSetting(culture As String, steps As Action)
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+        Try
+            steps()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
+    End Sub
 End Module
