@@ -10,7 +10,7 @@ Public Class DateFm
         For TheDay As Integer = 1 To 31
             'Join the strings with separators
             DateString = TheDay & "/" & MM.Text & "/" & YY.Text
-            'Keep the valid dates, read day first in any regional setting, that fall on the chosen day
+            'Keep the valid dates that fall on the chosen day, read day first whatever the regional setting
             If Date.TryParse(DateString, New Globalization.CultureInfo("en-GB"), Nothing, TheDate) Then
                 If TheDate.DayOfWeek.ToString() = Day.Text Then Found.Add(TheDay)
             End If
