@@ -27,9 +27,9 @@ Partial Class MenuFm
         Me.FindDay = New System.Windows.Forms.Button()
         Me.FindDate = New System.Windows.Forms.Button()
         Me.FindMonth = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.FindYear = New System.Windows.Forms.Button()
+        Me.Compare = New System.Windows.Forms.Button()
+        Me.Adjust = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -78,35 +78,35 @@ Partial Class MenuFm
         Me.FindMonth.Text = "Find Month"
         Me.FindMonth.UseVisualStyleBackColor = True
         '
-        'Button1
+        'FindYear
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 197)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(107, 37)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "Find Year"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.FindYear.Location = New System.Drawing.Point(16, 197)
+        Me.FindYear.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.FindYear.Name = "FindYear"
+        Me.FindYear.Size = New System.Drawing.Size(107, 37)
+        Me.FindYear.TabIndex = 4
+        Me.FindYear.Text = "Find Year"
+        Me.FindYear.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Compare
         '
-        Me.Button2.Location = New System.Drawing.Point(16, 252)
-        Me.Button2.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(107, 37)
-        Me.Button2.TabIndex = 5
-        Me.Button2.Text = "Compare"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Compare.Location = New System.Drawing.Point(16, 252)
+        Me.Compare.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Compare.Name = "Compare"
+        Me.Compare.Size = New System.Drawing.Size(107, 37)
+        Me.Compare.TabIndex = 5
+        Me.Compare.Text = "Compare"
+        Me.Compare.UseVisualStyleBackColor = True
         '
-        'Button3
+        'Adjust
         '
-        Me.Button3.Location = New System.Drawing.Point(16, 310)
-        Me.Button3.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(107, 37)
-        Me.Button3.TabIndex = 6
-        Me.Button3.Text = "Adjust"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Adjust.Location = New System.Drawing.Point(16, 310)
+        Me.Adjust.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Adjust.Name = "Adjust"
+        Me.Adjust.Size = New System.Drawing.Size(107, 37)
+        Me.Adjust.TabIndex = 6
+        Me.Adjust.Text = "Adjust"
+        Me.Adjust.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -174,9 +174,9 @@ Partial Class MenuFm
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Adjust)
+        Me.Controls.Add(Me.Compare)
+        Me.Controls.Add(Me.FindYear)
         Me.Controls.Add(Me.FindMonth)
         Me.Controls.Add(Me.FindDate)
         Me.Controls.Add(Me.FindDay)
@@ -193,9 +193,9 @@ Partial Class MenuFm
     Friend WithEvents FindDay As Button
     Friend WithEvents FindDate As Button
     Friend WithEvents FindMonth As Button
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
-    Friend WithEvents Button3 As Button
+    Friend WithEvents FindYear As Button
+    Friend WithEvents Compare As Button
+    Friend WithEvents Adjust As Button
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
     Friend WithEvents Label3 As Label

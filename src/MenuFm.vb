@@ -6,7 +6,7 @@ Public Class MenuFm
         End
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles FindDay.Click
+    Private Sub FindDay_Click(sender As Object, e As EventArgs) Handles FindDay.Click
         ' DayFm is the shared default instance, so repeated clicks reuse one form.
         DayFm.Show(sender)
     End Sub
@@ -19,18 +19,15 @@ Public Class MenuFm
         MonthFm.Show(sender)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, picks the button; this is Find Year.
-    ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub FindYear_Click(sender As Object, e As EventArgs) Handles FindYear.Click
         YearFm.Show(sender)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Compare_Click(sender As Object, e As EventArgs) Handles Compare.Click
         CompFm.Show(sender)
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Adjust_Click(sender As Object, e As EventArgs) Handles Adjust.Click
         AdjFm.Show(sender)
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Public Class MenuTests
     <Fact>
     Public Sub EachButtonOpensItsForm()
-        For Each pair In {"FindDay DayFm", "FindDate DateFm", "FindMonth MonthFm", "Button1 YearFm", "Button2 CompFm", "Button3 AdjFm"}
+        For Each pair In {"FindDay DayFm", "FindDate DateFm", "FindMonth MonthFm", "FindYear YearFm", "Compare CompFm", "Adjust AdjFm"}
             Dim names = pair.Split(" "c)
             Dim form = Open(names(0), names(1))
             Assert.NotNull(form)
@@ -63,7 +63,7 @@ End Class
 Public Class YearTests
     <Fact>
     Public Sub ListsTheYearsOrRejectsTheDate()
-        Dim form = Open("Button1", "YearFm")
+        Dim form = Open("FindYear", "YearFm")
         Dim years = Enumerable.Range(Date.Now.Year - 50, 101).Where(Function(y) New Date(y, 12, 25).DayOfWeek = DayOfWeek.Friday)
         Assert.Equal("The years are :- " & String.Join(", ", years), Find(form, "Day", "Friday", "DD", "25", "MM", "12"))
         UnderSetting("es-US", Sub() Assert.Equal("The years are :- " & String.Join(", ", years), Find(form)))
@@ -74,7 +74,7 @@ End Class
 Public Class CompareTests
     <Fact>
     Public Sub GivesDaysAndWeeksEitherWay()
-        Dim form = Open("Button2", "CompFm")
+        Dim form = Open("Compare", "CompFm")
         Dim answer = Find(form, "DD1", "1", "MM1", "1", "YY1", "2026", "DD2", "18", "MM2", "1", "YY2", "2026")
         Assert.Contains(" 17 Days", answer)
         Assert.Contains(" 2 weeks and  3 days.", answer)
@@ -86,7 +86,7 @@ Public Class CompareTests
 
     <Fact>
     Public Sub SecondDateErrorShowsOverFirst()
-        Dim form = Open("Button2", "CompFm")
+        Dim form = Open("Compare", "CompFm")
         Assert.Equal("Sorry - there is an error in your second date.", Find(form, "DD1", "40", "MM1", "1", "YY1", "2026", "DD2", "1", "MM2", "13", "YY2", "2026"))
         Assert.Equal("Sorry - there is an error in your first date.", Find(form, "MM2", "1"))
     End Sub
@@ -95,7 +95,7 @@ End Class
 Public Class AdjustTests
     <Fact>
     Public Sub AddsOrSubtractsWeeksAndDays()
-        Dim form = Open("Button3", "AdjFm")
+        Dim form = Open("Adjust", "AdjFm")
         Find(form, "DD1", "1", "MM1", "1", "YY1", "2026", "AdjSign", "+", "WkAdj", "2", "DayAdj", "3")
         Assert.Equal("18/01/2026", Ctl(form, "DD2").Text & "/" & Ctl(form, "MM2").Text & "/" & Ctl(form, "YY2").Text)
         Find(form, "AdjSign", "-")
@@ -108,7 +108,7 @@ Public Class AdjustTests
 
     <Fact>
     Public Sub RejectsABadAdjustment()
-        Dim form = Open("Button3", "AdjFm")
+        Dim form = Open("Adjust", "AdjFm")
         Assert.Equal("Sorry - there is an error in your adjustment value.", Find(form, "DD1", "1", "MM1", "1", "YY1", "2026", "WkAdj", "x", "DayAdj", "3"))
     End Sub
 End Class
