@@ -3,34 +3,34 @@ Public Class AdjFm
     Private Sub Find_Click(sender As Object, e As EventArgs) Handles Find.Click
         ' Stays True only if every check passes; each failure overwrites Answer, so the last
         ' failure's message shows.
-        Dim Err As Boolean = True
-        Dim DoIt As String = DD1.Text + "/" + MM1.Text + "/" + YY1.Text
+        Dim OK As Boolean = True
+        Dim DateString As String = DD1.Text + "/" + MM1.Text + "/" + YY1.Text
         Dim GoodDate As Date
 
         ' Read day first whatever the regional setting.
-        If Date.TryParse(DoIt, New Globalization.CultureInfo("en-GB"), Nothing, GoodDate) = False Then
-            Err = False
+        If Date.TryParse(DateString, New Globalization.CultureInfo("en-GB"), Nothing, GoodDate) = False Then
+            OK = False
             Answer.Text = "Sorry - there is an error in your date."
         End If
 
         ' Val gives 0 for non-numeric text, so an empty day or month fails here.
         If Val(DD1.Text) < 1 Or Val(DD1.Text) > 31 Or Val(MM1.Text) < 1 Or Val(MM1.Text) > 12 Then
-            Err = False
+            OK = False
             Answer.Text = "Sorry - there is an error in your date."
         End If
 
         ' A blank or single-space entry passes; Val reads it as 0.
         If Not (IsNumeric(WkAdj.Text) Or WkAdj.Text = " " Or WkAdj.Text = "") Then
-            Err = False
+            OK = False
             Answer.Text = "Sorry - there is an error in your adjustment value."
         End If
 
         If Not (IsNumeric(DayAdj.Text) Or DayAdj.Text = " " Or DayAdj.Text = "") Then
-            Err = False
+            OK = False
             Answer.Text = "Sorry - there is an error in your adjustment value."
         End If
 
-        If Err = True Then
+        If OK = True Then
             Dim Res As Date
 
             If AdjSign.Text = "+" Then
