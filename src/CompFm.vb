@@ -21,7 +21,7 @@ Public Class CompFm
             Answer.Text = "Sorry - there is an error in your second date."
         End If
 
-        ' Both this range check and the IsDate test must pass. Each failure overwrites the
+        ' Both this range check and the date parse must pass. Each failure overwrites the
         ' message, so an error in the second date shows over one in the first.
         If Val(DD1.Text) < 1 Or Val(DD1.Text) > 31 Or Val(MM1.Text) < 1 Or Val(MM1.Text) > 12 Then
             OK = False

@@ -23,7 +23,7 @@ Public Class DayFm
             Me.Answer.Visible = True
             Me.Answer.Text = "Sorry, that date is invalid."
         End If
-        ' Overrides a date IsDate accepted: month text outside 1 to 12 is rejected, including
+        ' Overrides a date the parse accepted: month text outside 1 to 12 is rejected, including
         ' empty text, which Val reads as 0.
         If Val(MM.Text) < 1 Or Val(MM.Text) > 12 Then
             Answer.Text = "Sorry, that date is invalid."
